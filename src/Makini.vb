@@ -71,9 +71,9 @@ Public Class Makini
 
             Dim Fileinfo As New IO.FileInfo(TextBox1.Text)
             Dim FileSize As Long = Fileinfo.Length
-            ' Length is a byte count and is shown unscaled. For example, a 200 KB file shows
-            ' 204800.
-            Label15.Text = FileSize
+            ' Length is a byte count, shown in KB to two places. For example, a 200 KB file shows
+            ' 200.
+            Label15.Text = Math.Round(FileSize / 1024, 2)
 
             ' Conversions write beside the source file, derived from TextBox1. TextBox2 is only
             ' checked for being non-empty.
