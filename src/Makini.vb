@@ -99,7 +99,7 @@ Public Class Makini
 
     Private Sub BunifuImageButton4_Click(sender As Object, e As EventArgs) Handles BunifuImageButton4.Click
         ' This button sits inside Panel5, which is hidden whenever TextBox1 is cleared.
-        Process.Start(New ProcessStartInfo(TextBox1.Text) With {.UseShellExecute = True})
+        DefaultHandler.Open(TextBox1.Text)
     End Sub
 
     ''' <summary>
@@ -149,7 +149,7 @@ Public Class Makini
                                     If MsgBx = vbYes Then
                                         ' Starting a document path opens it in the application
                                         ' registered for its extension.
-                                        System.Diagnostics.Process.Start(pdfFilePath)
+                                        DefaultHandler.Open(pdfFilePath)
                                     End If
                                 End If
                             End If
@@ -179,7 +179,7 @@ Public Class Makini
                                         Dim Style = 1
                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                         If MsgBx = vbYes Then
-                                            System.Diagnostics.Process.Start(pdfFilePath)
+                                            DefaultHandler.Open(pdfFilePath)
                                         End If
                                     End If
                                 End If
@@ -199,7 +199,7 @@ Public Class Makini
                                             Dim Style = 1
                                             MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                             If MsgBx = vbYes Then
-                                                System.Diagnostics.Process.Start(pdfFilePath)
+                                                DefaultHandler.Open(pdfFilePath)
                                             End If
                                         End If
                                     End If
@@ -230,7 +230,7 @@ Public Class Makini
                                                 Dim Style = 1
                                                 MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                 If MsgBx = vbYes Then
-                                                    System.Diagnostics.Process.Start(pdfFilePath)
+                                                    DefaultHandler.Open(pdfFilePath)
                                                 End If
                                             End If
                                         End If
@@ -265,7 +265,7 @@ Public Class Makini
                                                         Dim Style = 1
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                         If MsgBx = vbYes Then
-                                                            System.Diagnostics.Process.Start(jpegPage)
+                                                            DefaultHandler.Open(jpegPage)
                                                         End If
 
                                                     End If
@@ -286,7 +286,7 @@ Public Class Makini
                                                         Dim Style = 1
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                         If MsgBx = vbYes Then
-                                                            System.Diagnostics.Process.Start(pdfFilePath)
+                                                            DefaultHandler.Open(pdfFilePath)
                                                         End If
                                                     End If
                                                 End If
@@ -320,7 +320,7 @@ Public Class Makini
 
     Private Sub ToolStripMenuItem10_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem10.Click
         ' Opens the address with the shell's default handler for http links.
-        Process.Start("http://vendor.example/")
+        DefaultHandler.Open("http://vendor.example/")
     End Sub
 
     ''' <summary>
@@ -359,17 +359,17 @@ Public Class Makini
     End Class
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
-        Process.Start("http://vendor.example/")
+        DefaultHandler.Open("http://vendor.example/")
 
     End Sub
 
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
-        Process.Start("http://vendor.example/")
+        DefaultHandler.Open("http://vendor.example/")
 
     End Sub
 
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
-        Process.Start("http://vendor.example/Mauzo")
+        DefaultHandler.Open("http://vendor.example/Mauzo")
 
     End Sub
 
