@@ -1,4 +1,4 @@
-' Stand-in for a PDF page renderer, which is not rebuilt here: it draws only the page's words, in
+' Stand-in for a PDF page renderer, which is not rebuilt here: it draws only the page's letters, in
 ' black at their places and sizes on a white page. Pictures, lines and the PDF's own fonts are left out.
 Friend Module PageRenderer
     ''' <summary>The page as a bitmap of its width × dpi / 72 by its height × dpi / 72 pixels.</summary>
@@ -9,11 +9,11 @@ Friend Module PageRenderer
         Using g As Graphics = Graphics.FromImage(picture)
             g.Clear(Color.White)
             g.TextRenderingHint = Text.TextRenderingHint.AntiAlias
-            For Each word As Word In page.GetWords()
-                Dim baseline = word.Letters(0).StartBaseLine
-                Using font As New Font(FontFamily.GenericSansSerif, CSng(Math.Max(1, word.Letters(0).PointSize * scale)), GraphicsUnit.Pixel)
+            For Each letter As Letter In page.Letters
+                Using font As New Font(FontFamily.GenericSansSerif, CSng(Math.Max(1, letter.PointSize * scale)), GraphicsUnit.Pixel)
                     Dim ascent As Double = font.Size * font.FontFamily.GetCellAscent(font.Style) / font.FontFamily.GetEmHeight(font.Style)
-                    g.DrawString(word.Text, font, Brushes.Black, CSng(baseline.X * scale), CSng((page.Height - baseline.Y) * scale - ascent))
+                    g.DrawString(letter.Value, font, Brushes.Black, CSng(letter.StartBaseLine.X * scale),
+                                 CSng((page.Height - letter.StartBaseLine.Y) * scale - ascent), StringFormat.GenericTypographic)
                 End Using
             Next
         End Using
