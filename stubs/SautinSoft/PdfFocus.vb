@@ -134,9 +134,11 @@ Public Class PdfFocus
                 Dim png As Byte() = PngBytes(picture)
                 If png Is Nothing Then Continue For
                 number += 1
-                Dim file As String = IO.Path.GetFullPath(IO.Path.Combine(folder, String.Format("page{0}_image{1}.png", page.Number, number)))
-                Dim source As String = "data:image/png;base64," & Convert.ToBase64String(png)
-                If Not HtmlOptions.IncludeImageInHtml Then
+                Dim source As String
+                If HtmlOptions.IncludeImageInHtml Then
+                    source = "data:image/png;base64," & Convert.ToBase64String(png)
+                Else
+                    Dim file As String = IO.Path.GetFullPath(IO.Path.Combine(folder, String.Format("page{0}_image{1}.png", page.Number, number)))
                     Directory.CreateDirectory(folder)
                     IO.File.WriteAllBytes(file, png)
                     source = New Uri(IO.Path.GetFullPath(path)).MakeRelativeUri(New Uri(file)).ToString()
