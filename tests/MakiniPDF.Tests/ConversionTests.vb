@@ -1,6 +1,3 @@
-Imports NPOI.HSSF.UserModel
-Imports NPOI.XWPF.UserModel
-
 Public Class ConversionTests
     Private Const Converted As String = "File Converted: File has been Converted Successifully, Open now?"
 

@@ -1,7 +1,3 @@
-Imports UglyToad.PdfPig.Core
-Imports UglyToad.PdfPig.Fonts.Standard14Fonts
-Imports UglyToad.PdfPig.Writer
-
 ''' <summary>Makes the PDFs that the tests add, with PdfPig's builder, in a folder of their own.</summary>
 Friend Module SamplePdf
     ''' <summary>Page 1: a line of text, a table row and a small picture. Page 2: a line of text.</summary>

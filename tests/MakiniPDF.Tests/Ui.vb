@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the program's windows as a user does: clicks a control through its own click path, and
 ''' answers the modal windows that a click opens from inside their own message loop.
