@@ -9,11 +9,14 @@ Friend Module PageRenderer
         Using g As Graphics = Graphics.FromImage(picture)
             g.Clear(Color.White)
             g.TextRenderingHint = Text.TextRenderingHint.AntiAlias
-            For Each letter As Letter In page.Letters
-                Using font As New Font(FontFamily.GenericSansSerif, CSng(Math.Max(1, letter.PointSize * scale)), GraphicsUnit.Pixel)
+            ' One font for each size on the page, not one for each letter.
+            For Each sameSize In page.Letters.GroupBy(Function(letter) letter.PointSize)
+                Using font As New Font(FontFamily.GenericSansSerif, CSng(Math.Max(1, sameSize.Key * scale)), GraphicsUnit.Pixel)
                     Dim ascent As Double = font.Size * font.FontFamily.GetCellAscent(font.Style) / font.FontFamily.GetEmHeight(font.Style)
-                    g.DrawString(letter.Value, font, Brushes.Black, CSng(letter.StartBaseLine.X * scale),
-                                 CSng((page.Height - letter.StartBaseLine.Y) * scale - ascent), StringFormat.GenericTypographic)
+                    For Each letter As Letter In sameSize
+                        g.DrawString(letter.Value, font, Brushes.Black, CSng(letter.StartBaseLine.X * scale),
+                                     CSng((page.Height - letter.StartBaseLine.Y) * scale - ascent), StringFormat.GenericTypographic)
+                    Next
                 End Using
             Next
         End Using
