@@ -140,9 +140,9 @@ Public Class Makini
                                 ' convert
                                 Dim result As Integer = f.ToWord(pdfFilePath)
                                 Dim FD As New FolderBrowserDialog
-                                ' Only a zero result offers to open the output. Any other result
-                                ' ends without a message.
-                                If result = 0 Then
+                                ' Only a zero result, with "Open file after convertion" ticked, offers
+                                ' to open the output. Otherwise it ends without a message.
+                                If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                     Dim MsgBx As String
                                     Dim Style = 1
                                     MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
@@ -174,7 +174,7 @@ Public Class Makini
 
                                     Dim result As Integer = f.ToExcel(pdfFilePath)
 
-                                    If result = 0 Then
+                                    If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                         Dim MsgBx As String
                                         Dim Style = 1
                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
@@ -194,7 +194,7 @@ Public Class Makini
                                     If f.PageCount > 0 Then
                                         ' convert
                                         Dim result As Integer = f.ToXml(pdfFilePath)
-                                        If result = 0 Then
+                                        If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                             Dim MsgBx As String
                                             Dim Style = 1
                                             MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
@@ -225,7 +225,7 @@ Public Class Makini
                                         If f.PageCount > 0 Then
                                             ' convert
                                             Dim result As Integer = f.ToHtml(pdfFilePath)
-                                            If result = 0 Then
+                                            If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                                 Dim MsgBx As String
                                                 Dim Style = 1
                                                 MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
@@ -259,7 +259,7 @@ Public Class Makini
                                                     ' The loop continues after the dialog closes, so
                                                     ' page 1 can open while later pages are still being
                                                     ' written.
-                                                    If page = 1 AndAlso result = 0 Then
+                                                    If page = 1 AndAlso result = 0 AndAlso BunifuCheckbox1.Checked Then
 
                                                         Dim MsgBx As String
                                                         Dim Style = 1
@@ -281,7 +281,7 @@ Public Class Makini
                                                 If f.PageCount > 0 Then
                                                     ' convert
                                                     Dim result As Integer = f.ToText(pdfFilePath)
-                                                    If result = 0 Then
+                                                    If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                                         Dim MsgBx As String
                                                         Dim Style = 1
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")

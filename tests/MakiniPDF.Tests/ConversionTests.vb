@@ -102,6 +102,18 @@ Public Class ConversionTests
     End Sub
 
     <Fact>
+    Public Sub UntickingOpenFileAfterConvertionWritesTheOutputWithNoPrompt()
+        Using window As New Makini()
+            Dim pdf = SamplePdf.Make()
+            AddPdf(window, pdf)
+            ClickOn(window.BunifuCheckbox1)
+            window.ComboBox1.SelectedItem = "Text"
+            Assert.Empty(Dialogs(Sub() ClickOn(window.BunifuFlatButton1)))
+            Assert.True(IO.File.Exists(IO.Path.ChangeExtension(pdf, ".txt")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnOutputThatCannotBeWrittenShowsTheError()
         Using window As New Makini()
             Dim pdf = SamplePdf.Make()
