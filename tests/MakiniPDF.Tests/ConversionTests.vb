@@ -108,7 +108,7 @@ Public Class ConversionTests
             AddPdf(window, pdf)
             ClickOn(window.BunifuCheckbox1)
             window.ComboBox1.SelectedItem = "Text"
-            Assert.Empty(Dialogs(Sub() ClickOn(window.BunifuFlatButton1)))
+            Assert.Empty(Dialogs(Sub() ClickOn(window.BunifuFlatButton1), "No"))
             Assert.True(IO.File.Exists(IO.Path.ChangeExtension(pdf, ".txt")))
         End Using
     End Sub
