@@ -312,7 +312,7 @@ Public Class Makini
 
     End Sub
     ''' <summary>
-    ''' Opens the dialog held in OpenFile.
+    ''' Shows the Support Us window, the OpenFile form, as a modal dialog. It holds no file dialog.
     ''' </summary>
     Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
         OpenFile.ShowDialog()
