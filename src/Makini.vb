@@ -125,12 +125,12 @@ Public Class Makini
 
                         If (ComboBox1.Text = "Microsoft Word") Then
 
-                            Dim wordFilePath As String = TextBox1.Text
+                            Dim pdfFilePath As String = TextBox1.Text
                             ' For example, C:\Docs\a.pdf becomes C:\Docs\a.docx.
-                            Dim pdfFilePath As String = IO.Path.ChangeExtension(wordFilePath, ".docx")
+                            Dim wordFilePath As String = IO.Path.ChangeExtension(pdfFilePath, ".docx")
                             Dim f As New PdfFocus()
 
-                            f.OpenPdf(wordFilePath)
+                            f.OpenPdf(pdfFilePath)
 
                             ' A PDF with zero pages skips conversion with no message.
                             If f.PageCount > 0 Then
@@ -138,7 +138,7 @@ Public Class Makini
                                 f.WordOptions.Format = PdfFocus.CWordOptions.eWordDocument.Docx
 
                                 ' convert
-                                Dim result As Integer = f.ToWord(pdfFilePath)
+                                Dim result As Integer = f.ToWord(wordFilePath)
                                 Dim FD As New FolderBrowserDialog
                                 ' Only a zero result, with "Open file after convertion" ticked, offers
                                 ' to open the output. Otherwise it ends without a message.
@@ -149,17 +149,17 @@ Public Class Makini
                                     If MsgBx = vbYes Then
                                         ' Starting a document path opens it in the application
                                         ' registered for its extension.
-                                        DefaultHandler.Open(pdfFilePath)
+                                        DefaultHandler.Open(wordFilePath)
                                     End If
                                 End If
                             End If
 
                         Else
                             If (ComboBox1.Text = "Microsoft Excel") Then
-                                Dim excelFilePath As String = TextBox1.Text
+                                Dim pdfFilePath As String = TextBox1.Text
 
                                 ' Output is written with the .xls extension.
-                                Dim pdfFilePath As String = IO.Path.ChangeExtension(excelFilePath, ".xls")
+                                Dim excelFilePath As String = IO.Path.ChangeExtension(pdfFilePath, ".xls")
 
 
                                 Dim f As New PdfFocus()
@@ -167,79 +167,79 @@ Public Class Makini
                                 f.ExcelOptions.PreservePageLayout = True
                                 ' The Excel options are set before OpenPdf. They are read when
                                 ' ToExcel runs.
-                                f.OpenPdf(excelFilePath)
+                                f.OpenPdf(pdfFilePath)
 
                                 If f.PageCount > 0 Then
                                     ' convert
 
-                                    Dim result As Integer = f.ToExcel(pdfFilePath)
+                                    Dim result As Integer = f.ToExcel(excelFilePath)
 
                                     If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                         Dim MsgBx As String
                                         Dim Style = 1
                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                         If MsgBx = vbYes Then
-                                            DefaultHandler.Open(pdfFilePath)
+                                            DefaultHandler.Open(excelFilePath)
                                         End If
                                     End If
                                 End If
                             Else
                                 If (ComboBox1.Text = "XML") Then
-                                    Dim excelFilePath As String = TextBox1.Text
-                                    Dim pdfFilePath As String = IO.Path.ChangeExtension(excelFilePath, ".xml")
+                                    Dim pdfFilePath As String = TextBox1.Text
+                                    Dim xmlFilePath As String = IO.Path.ChangeExtension(pdfFilePath, ".xml")
                                     Dim f As New PdfFocus()
                                     f.XmlOptions.ConvertNonTabularDataToSpreadsheet = False
-                                    f.OpenPdf(excelFilePath)
+                                    f.OpenPdf(pdfFilePath)
 
                                     If f.PageCount > 0 Then
                                         ' convert
-                                        Dim result As Integer = f.ToXml(pdfFilePath)
+                                        Dim result As Integer = f.ToXml(xmlFilePath)
                                         If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                             Dim MsgBx As String
                                             Dim Style = 1
                                             MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                             If MsgBx = vbYes Then
-                                                DefaultHandler.Open(pdfFilePath)
+                                                DefaultHandler.Open(xmlFilePath)
                                             End If
                                         End If
                                     End If
 
                                 Else
                                     If (ComboBox1.Text = "HTML") Then
-                                        Dim htmlFilePath As String = TextBox1.Text
-                                        Dim pdfFilePath As String = IO.Path.ChangeExtension(htmlFilePath, ".htm")
+                                        Dim pdfFilePath As String = TextBox1.Text
+                                        Dim htmlFilePath As String = IO.Path.ChangeExtension(pdfFilePath, ".htm")
                                         Dim f As New PdfFocus()
                                         ' Images go to a sibling folder named after the source.
                                         ' For example, report.pdf produces report_images beside
                                         ' it. They are PNG files linked from the page, not
                                         ' embedded.
-                                        f.HtmlOptions.ImageFolder = IO.Path.GetDirectoryName(htmlFilePath)
-                                        f.HtmlOptions.ImageSubFolder = String.Format("{0}_images", IO.Path.GetFileNameWithoutExtension(htmlFilePath))
+                                        f.HtmlOptions.ImageFolder = IO.Path.GetDirectoryName(pdfFilePath)
+                                        f.HtmlOptions.ImageSubFolder = String.Format("{0}_images", IO.Path.GetFileNameWithoutExtension(pdfFilePath))
                                         f.HtmlOptions.ImageType = PdfFocus.CHtmlOptions.eHtmlImageType.Png
                                         f.HtmlOptions.IncludeImageInHtml = False
                                         ' Every HTML output gets this same title, whatever the
                                         ' source.
                                         f.HtmlOptions.Title = "Simple text"
-                                        f.OpenPdf(htmlFilePath)
+                                        f.OpenPdf(pdfFilePath)
 
                                         If f.PageCount > 0 Then
                                             ' convert
-                                            Dim result As Integer = f.ToHtml(pdfFilePath)
+                                            Dim result As Integer = f.ToHtml(htmlFilePath)
                                             If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                                 Dim MsgBx As String
                                                 Dim Style = 1
                                                 MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                 If MsgBx = vbYes Then
-                                                    DefaultHandler.Open(pdfFilePath)
+                                                    DefaultHandler.Open(htmlFilePath)
                                                 End If
                                             End If
                                         End If
                                     Else
                                         If (ComboBox1.Text = "Image") Then
                                             Dim f As New PdfFocus
-                                            Dim imageFilePath As String = TextBox1.Text
-                                            Dim imageFolder As String = IO.Path.GetDirectoryName(imageFilePath)
-                                            f.OpenPdf(imageFilePath)
+                                            Dim pdfFilePath As String = TextBox1.Text
+                                            Dim imageFolder As String = IO.Path.GetDirectoryName(pdfFilePath)
+                                            f.OpenPdf(pdfFilePath)
                                             If f.PageCount > 0 Then
                                                 f.ImageOptions.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
                                                 f.ImageOptions.Dpi = 200
@@ -273,20 +273,20 @@ Public Class Makini
                                             End If
                                         Else
                                             If (ComboBox1.Text = "Text") Then
-                                                Dim textFilePath As String = TextBox1.Text
-                                                Dim pdfFilePath As String = IO.Path.ChangeExtension(textFilePath, ".txt")
+                                                Dim pdfFilePath As String = TextBox1.Text
+                                                Dim textFilePath As String = IO.Path.ChangeExtension(pdfFilePath, ".txt")
                                                 Dim f As New PdfFocus()
-                                                f.OpenPdf(textFilePath)
+                                                f.OpenPdf(pdfFilePath)
 
                                                 If f.PageCount > 0 Then
                                                     ' convert
-                                                    Dim result As Integer = f.ToText(pdfFilePath)
+                                                    Dim result As Integer = f.ToText(textFilePath)
                                                     If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                                         Dim MsgBx As String
                                                         Dim Style = 1
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                         If MsgBx = vbYes Then
-                                                            DefaultHandler.Open(pdfFilePath)
+                                                            DefaultHandler.Open(textFilePath)
                                                         End If
                                                     End If
                                                 End If
