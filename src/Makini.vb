@@ -42,7 +42,6 @@ Public Class Makini
 
     Private Sub BunifuImageButton1_Click(sender As Object, e As EventArgs) Handles BunifuImageButton1.Click
         Dim MsgBx As String
-        Dim Style = 1
         MsgBx = MsgBox("Are you sure you want to close the System?", MsgBoxStyle.YesNo, "Confirm Exit")
         ' End stops the process at once, so FormClosing handlers and Dispose do not run.
         If MsgBx = vbYes Then
@@ -139,12 +138,10 @@ Public Class Makini
 
                                 ' convert
                                 Dim result As Integer = f.ToWord(wordFilePath)
-                                Dim FD As New FolderBrowserDialog
                                 ' Only a zero result, with "Open file after convertion" ticked, offers
                                 ' to open the output. Otherwise it ends without a message.
                                 If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                     Dim MsgBx As String
-                                    Dim Style = 1
                                     MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                     If MsgBx = vbYes Then
                                         ' Starting a document path opens it in the application
@@ -176,7 +173,6 @@ Public Class Makini
 
                                     If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                         Dim MsgBx As String
-                                        Dim Style = 1
                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                         If MsgBx = vbYes Then
                                             DefaultHandler.Open(excelFilePath)
@@ -196,7 +192,6 @@ Public Class Makini
                                         Dim result As Integer = f.ToXml(xmlFilePath)
                                         If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                             Dim MsgBx As String
-                                            Dim Style = 1
                                             MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                             If MsgBx = vbYes Then
                                                 DefaultHandler.Open(xmlFilePath)
@@ -227,7 +222,6 @@ Public Class Makini
                                             Dim result As Integer = f.ToHtml(htmlFilePath)
                                             If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                                 Dim MsgBx As String
-                                                Dim Style = 1
                                                 MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                 If MsgBx = vbYes Then
                                                     DefaultHandler.Open(htmlFilePath)
@@ -262,7 +256,6 @@ Public Class Makini
                                                     If page = 1 AndAlso result = 0 AndAlso BunifuCheckbox1.Checked Then
 
                                                         Dim MsgBx As String
-                                                        Dim Style = 1
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                         If MsgBx = vbYes Then
                                                             DefaultHandler.Open(jpegPage)
@@ -283,7 +276,6 @@ Public Class Makini
                                                     Dim result As Integer = f.ToText(textFilePath)
                                                     If result = 0 AndAlso BunifuCheckbox1.Checked Then
                                                         Dim MsgBx As String
-                                                        Dim Style = 1
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                         If MsgBx = vbYes Then
                                                             DefaultHandler.Open(textFilePath)
