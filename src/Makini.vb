@@ -41,7 +41,7 @@ Public Class Makini
 
 
     Private Sub BunifuImageButton1_Click(sender As Object, e As EventArgs) Handles BunifuImageButton1.Click
-        Dim MsgBx As String
+        Dim MsgBx As MsgBoxResult
         MsgBx = MsgBox("Are you sure you want to close the System?", MsgBoxStyle.YesNo, "Confirm Exit")
         ' End stops the process at once, so FormClosing handlers and Dispose do not run.
         If MsgBx = vbYes Then
@@ -141,7 +141,7 @@ Public Class Makini
                                 ' Only a zero result, with "Open file after convertion" ticked, offers
                                 ' to open the output. Otherwise it ends without a message.
                                 If result = 0 AndAlso BunifuCheckbox1.Checked Then
-                                    Dim MsgBx As String
+                                    Dim MsgBx As MsgBoxResult
                                     MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                     If MsgBx = vbYes Then
                                         ' Starting a document path opens it in the application
@@ -172,7 +172,7 @@ Public Class Makini
                                     Dim result As Integer = f.ToExcel(excelFilePath)
 
                                     If result = 0 AndAlso BunifuCheckbox1.Checked Then
-                                        Dim MsgBx As String
+                                        Dim MsgBx As MsgBoxResult
                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                         If MsgBx = vbYes Then
                                             DefaultHandler.Open(excelFilePath)
@@ -191,7 +191,7 @@ Public Class Makini
                                         ' convert
                                         Dim result As Integer = f.ToXml(xmlFilePath)
                                         If result = 0 AndAlso BunifuCheckbox1.Checked Then
-                                            Dim MsgBx As String
+                                            Dim MsgBx As MsgBoxResult
                                             MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                             If MsgBx = vbYes Then
                                                 DefaultHandler.Open(xmlFilePath)
@@ -221,7 +221,7 @@ Public Class Makini
                                             ' convert
                                             Dim result As Integer = f.ToHtml(htmlFilePath)
                                             If result = 0 AndAlso BunifuCheckbox1.Checked Then
-                                                Dim MsgBx As String
+                                                Dim MsgBx As MsgBoxResult
                                                 MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                 If MsgBx = vbYes Then
                                                     DefaultHandler.Open(htmlFilePath)
@@ -255,7 +255,7 @@ Public Class Makini
                                                     ' written.
                                                     If page = 1 AndAlso result = 0 AndAlso BunifuCheckbox1.Checked Then
 
-                                                        Dim MsgBx As String
+                                                        Dim MsgBx As MsgBoxResult
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                         If MsgBx = vbYes Then
                                                             DefaultHandler.Open(jpegPage)
@@ -275,7 +275,7 @@ Public Class Makini
                                                     ' convert
                                                     Dim result As Integer = f.ToText(textFilePath)
                                                     If result = 0 AndAlso BunifuCheckbox1.Checked Then
-                                                        Dim MsgBx As String
+                                                        Dim MsgBx As MsgBoxResult
                                                         MsgBx = MsgBox("File has been Converted Successifully, Open now?", MsgBoxStyle.YesNo, "File Converted")
                                                         If MsgBx = vbYes Then
                                                             DefaultHandler.Open(textFilePath)
