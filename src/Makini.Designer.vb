@@ -752,7 +752,7 @@ Partial Class Makini
         '
         Me.BunifuImageButton2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.BunifuImageButton2.BackColor = System.Drawing.Color.White
-        Me.BunifuImageButton2.Image = Global.Makini_PDF.My.Resources.Resources.shejiyeiconbizidgglmjy
+        Me.BunifuImageButton2.Image = Global.Makini_PDF.My.Resources.Resources.maximize
         Me.BunifuImageButton2.ImageActive = Nothing
         Me.BunifuImageButton2.Location = New System.Drawing.Point(924, 3)
         Me.BunifuImageButton2.Name = "BunifuImageButton2"

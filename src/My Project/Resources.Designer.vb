@@ -56,9 +56,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property shejiyeiconbizidgglmjy() As System.Drawing.Bitmap
+        Friend ReadOnly Property maximize() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("shejiyeiconbizidgglmjy", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("maximize", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
 
